@@ -97,4 +97,134 @@ Partial Public Class Form1
          As Int32
     End Function
 
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        AddHandler Player1.MediaOpened, AddressOf Player1_MediaOpened
+        AddHandler Player1.MediaEnded, AddressOf Player1_MediaEnded
+        AddHandler Player1.MediaFailed, AddressOf Player1_MediaFailed
+        Player1.AllowDrop = True
+        AddHandler Player1.Drop, AddressOf Player1_Drop
+    End Sub
+
+    ''' <summary>Plays a file's path or a web address from its start.</summary>
+    Private Sub PlayMedia(ByVal location As String)
+        Dim source As Uri = Nothing
+        If Not Uri.TryCreate(location, UriKind.Absolute, source) Then
+            ShowMediaError()
+            Return
+        End If
+        Player1.Source = source
+        Player1.Play()
+        Playing = True
+    End Sub
+
+    Private Sub ShowMediaError()
+        ErrorLabel.Show()
+        SystemSounds.Hand.Play()
+    End Sub
+
+    Private Sub GlassButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton5.Click
+        OpenPanel.Visible = Not OpenPanel.Visible
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
+        OpenPanel.Hide()
+        Using dialog As New OpenFileDialog With {.Title = "Open File",
+            .Filter = "Media files|*.mp3;*.wav;*.wma;*.m4a;*.aac;*.flac;*.ogg;*.mp4;*.m4v;*.wmv;*.avi;*.mkv;*.mov;*.mpg;*.mpeg;*.3gp|All files|*.*"}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then PlayMedia(dialog.FileName)
+        End Using
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
+        OpenPanel.Hide()
+        Dim address = InputBox("Web address of the media:", "Play via URL").Trim()
+        If address <> "" Then PlayMedia(address)
+    End Sub
+
+    Private Sub Form1_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs) Handles Me.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    Private Sub Form1_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles Me.DragDrop
+        PlayMedia(CType(e.Data.GetData(DataFormats.FileDrop), String())(0))
+    End Sub
+
+    Private Sub Player1_Drop(ByVal sender As Object, ByVal e As System.Windows.DragEventArgs)
+        If e.Data.GetDataPresent(System.Windows.DataFormats.FileDrop) Then
+            PlayMedia(CType(e.Data.GetData(System.Windows.DataFormats.FileDrop), String())(0))
+        End If
+    End Sub
+
+    Private Sub GlassButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton1.Click
+        If Playing Then Player1.Pause() Else Player1.Play()
+        Playing = Not Playing
+    End Sub
+
+    Private Sub GlassButton2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton2.Click
+        Player1.Stop()
+        Playing = False
+    End Sub
+
+    Private Sub GlassButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton4.Click
+        Dim position = Player1.Position - TimeSpan.FromSeconds(10)
+        Player1.Position = If(position < TimeSpan.Zero, TimeSpan.Zero, position)
+    End Sub
+
+    Private Sub GlassButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton6.Click
+        Player1.Position += TimeSpan.FromSeconds(10)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        LabelTime.Text = Player1.Position.ToString("hh\:mm\:ss")
+        If Player1.NaturalDuration.HasTimeSpan Then
+            ProgressBarX2.Maximum = CInt(Player1.NaturalDuration.TimeSpan.TotalMilliseconds)
+            ProgressBarX2.Value = Math.Min(CInt(Player1.Position.TotalMilliseconds), ProgressBarX2.Maximum)
+        End If
+        BufferImage.Visible = Player1.IsBuffering
+        BufferText.Visible = Player1.IsBuffering
+    End Sub
+
+    Private Sub Player1_MediaOpened(ByVal sender As Object, ByVal e As EventArgs)
+        Animator1.Hide(StartUpPic)
+        ErrorLabel.Hide()
+        Dim source = Player1.Source
+        LabelSongNameMP3.Text = IO.Path.GetFileName(source.LocalPath)
+        LabelSongArtistMP3.Text = ""
+        PictureSongAlbumMP3.Image = Nothing
+        If source.IsFile Then
+            ConvertLocation = source.LocalPath
+            ReadFileInformation()
+        End If
+        GlassButton7.Enabled = source.IsFile
+        GlassButton8.Enabled = source.IsFile
+        PanelMP3File.Visible = Not Player1.HasVideo
+    End Sub
+
+    ''' <summary>Reads the tags of the file at ConvertLocation, once, when it opens.</summary>
+    Private Sub ReadFileInformation()
+        Try
+            Using file = TagLib.File.Create(ConvertLocation)
+                If Not String.IsNullOrEmpty(file.Tag.Title) Then LabelSongNameMP3.Text = file.Tag.Title
+                LabelSongArtistMP3.Text = file.Tag.JoinedPerformers
+                If file.Tag.Pictures.Length > 0 Then
+                    PictureSongAlbumMP3.Image = Image.FromStream(New IO.MemoryStream(file.Tag.Pictures(0).Data.Data))
+                End If
+            End Using
+        Catch ex As TagLib.UnsupportedFormatException
+        Catch ex As TagLib.CorruptFileException
+        End Try
+    End Sub
+
+    Private Sub Player1_MediaEnded(ByVal sender As Object, ByVal e As EventArgs)
+        Player1.Stop()
+        Playing = False
+    End Sub
+
+    Private Sub Player1_MediaFailed(ByVal sender As Object, ByVal e As EventArgs)
+        ShowMediaError()
+    End Sub
+
+    Private Sub Slider1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Slider1.ValueChanged
+        Player1.SpeedRatio = Slider1.Value
+    End Sub
+
 End Class

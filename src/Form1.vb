@@ -103,6 +103,13 @@ Partial Public Class Form1
         AddHandler Player1.MediaFailed, AddressOf Player1_MediaFailed
         Player1.AllowDrop = True
         AddHandler Player1.Drop, AddressOf Player1_Drop
+        If Environment.OSVersion.Platform = PlatformID.Win32NT AndAlso Environment.OSVersion.Version.Major >= 6 Then
+            DwmIsCompositionEnabled(_aeroEnabled)
+            If _aeroEnabled Then
+                dwmMargins = New MARGINS With {.cxLeftWidth = -1, .cxRightWidth = -1, .cyTopHeight = -1, .cyBottomHeight = -1}
+                _marginOk = DwmExtendFrameIntoClientArea(Handle, dwmMargins) = 0
+            End If
+        End If
     End Sub
 
     ''' <summary>Plays a file's path or a web address from its start.</summary>
@@ -199,14 +206,39 @@ Partial Public Class Form1
         PanelMP3File.Visible = Not Player1.HasVideo
     End Sub
 
-    ''' <summary>Reads the tags of the file at ConvertLocation, once, when it opens.</summary>
+    ''' <summary>
+    ''' Shows the file at ConvertLocation in the audio view, the File Information panel and the converter,
+    ''' with its tags read once, when it opens.
+    ''' </summary>
     Private Sub ReadFileInformation()
+        Dim extension = IO.Path.GetExtension(ConvertLocation)
+        SongName.Text = IO.Path.GetFileName(ConvertLocation)
+        Label4.Text = SongName.Text
+        Label3.Text = "Current File Type: " & extension
+        SongLocaction.Text = "Location : " & ConvertLocation
+        SongFileType.Text = "File Type : " & extension
+        SongDuration.Text = "Duration : "
+        Label15.Text = "Artist : "
+        Label14.Text = "Album : "
+        Label16.Text = "Year : "
+        Label17.Text = "Track # : "
+        SongThumb.Image = Nothing
         Try
             Using file = TagLib.File.Create(ConvertLocation)
-                If Not String.IsNullOrEmpty(file.Tag.Title) Then LabelSongNameMP3.Text = file.Tag.Title
-                LabelSongArtistMP3.Text = file.Tag.JoinedPerformers
-                If file.Tag.Pictures.Length > 0 Then
-                    PictureSongAlbumMP3.Image = Image.FromStream(New IO.MemoryStream(file.Tag.Pictures(0).Data.Data))
+                Dim tag = file.Tag
+                If Not String.IsNullOrEmpty(tag.Title) Then
+                    LabelSongNameMP3.Text = tag.Title
+                    SongName.Text = tag.Title
+                End If
+                LabelSongArtistMP3.Text = tag.JoinedPerformers
+                SongDuration.Text &= file.Properties.Duration.ToString("hh\:mm\:ss")
+                Label15.Text &= tag.JoinedPerformers
+                Label14.Text &= tag.Album
+                Label16.Text &= If(tag.Year = 0, "", tag.Year.ToString())
+                Label17.Text &= If(tag.Track = 0, "", tag.Track.ToString())
+                If tag.Pictures.Length > 0 Then
+                    PictureSongAlbumMP3.Image = Image.FromStream(New IO.MemoryStream(tag.Pictures(0).Data.Data))
+                    SongThumb.Image = PictureSongAlbumMP3.Image
                 End If
             End Using
         Catch ex As TagLib.UnsupportedFormatException
@@ -225,6 +257,134 @@ Partial Public Class Form1
 
     Private Sub Slider1_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Slider1.ValueChanged
         Player1.SpeedRatio = Slider1.Value
+    End Sub
+
+    ''' <summary>
+    ''' Shows one of LibraryPanel's panels over the player and hides the other two; asking for the panel
+    ''' that is already showing hides LibraryPanel.
+    ''' </summary>
+    Private Sub ShowLibraryPanel(ByVal panelToShow As Control)
+        If LibraryPanel.Visible AndAlso panelToShow.Visible Then
+            Animator2.Hide(LibraryPanel)
+            Return
+        End If
+        For Each libraryPart As Control In {PanelEx2, PanelEx3, PanelEx4}
+            libraryPart.Visible = libraryPart Is panelToShow
+        Next
+        Animator2.Show(LibraryPanel)
+    End Sub
+
+    Private Sub GlassButton7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton7.Click, ButtonItem2.Click
+        ShowLibraryPanel(PanelEx2)
+    End Sub
+
+    Private Sub GlassButton10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton10.Click, ButtonItem4.Click
+        ShowLibraryPanel(PanelEx4)
+    End Sub
+
+    Private Sub GlassButton8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton8.Click, ButtonItem3.Click
+        ShowLibraryPanel(PanelEx3)
+    End Sub
+
+    Private Sub Label11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label11.Click
+        Process.Start(Label11.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Converts the file at ConvertLocation with ffmpeg to the type chosen in ComboBox1, beside the original
+    ''' under the same name, on a thread of its own while ConvertLabel shows.
+    ''' </summary>
+    Private Sub GlassButton9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton9.Click
+        Dim extension = ComboBox1.Text.Trim()
+        ConvertLabelError.Visible = extension = ""
+        If extension = "" Then Return
+        Dim arguments = String.Format("-y -i ""{0}"" ""{1}""", ConvertLocation, IO.Path.ChangeExtension(ConvertLocation, extension))
+        ConvertLabel.Show()
+        Dim converter As New Thread(
+            Sub()
+                Try
+                    Using ffmpeg = Process.Start(New ProcessStartInfo("ffmpeg", arguments) With {.UseShellExecute = False, .CreateNoWindow = True})
+                        ffmpeg.WaitForExit()
+                    End Using
+                Catch ex As Win32Exception
+                    SystemSounds.Hand.Play()
+                Finally
+                    BeginInvoke(New MethodInvoker(AddressOf ConvertLabel.Hide))
+                End Try
+            End Sub) With {.IsBackground = True}
+        converter.Start()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+        Close()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
+        WindowState = If(WindowState = FormWindowState.Maximized, FormWindowState.Normal, FormWindowState.Maximized)
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+        WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub Panel_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel.MouseDown, Pic.MouseDown
+        capt = True
+        a = MousePosition.X - Left
+        b = MousePosition.Y - Top
+    End Sub
+
+    Private Sub Panel_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel.MouseMove, Pic.MouseMove
+        If capt Then Location = New Point(MousePosition.X - a, MousePosition.Y - b)
+    End Sub
+
+    Private Sub Panel_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel.MouseUp, Pic.MouseUp
+        capt = False
+    End Sub
+
+    ''' <summary>Where the cursor took hold of the grip, in the grip's own coordinates.</summary>
+    Private resizeGrip As Point
+
+    Private Sub lblresize_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lblresize.MouseDown
+        resizeGrip = e.Location
+    End Sub
+
+    Private Sub lblresize_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lblresize.MouseMove
+        If e.Button = MouseButtons.Left Then Size = New Size(Width + e.X - resizeGrip.X, Height + e.Y - resizeGrip.Y)
+    End Sub
+
+    Private Sub GlassButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton3.Click
+        If IsFullscreen Then
+            Button1_Click(sender, e)
+            Return
+        End If
+        FormBorderStyle = FormBorderStyle.None
+        WindowState = FormWindowState.Maximized
+        Panel.Hide()
+        Full.Show()
+        Full2.Show()
+        Button1.Show()
+        IsFullscreen = True
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        FormBorderStyle = FormBorderStyle.Sizable
+        WindowState = FormWindowState.Normal
+        Panel.Show()
+        Full.Hide()
+        Full2.Hide()
+        Button1.Hide()
+        IsFullscreen = False
+    End Sub
+
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        If Not TaskbarManager.IsPlatformSupported Then Return
+        Btn1 = New ThumbnailToolBarButton(Icon, "Back 10 seconds")
+        Btn2 = New ThumbnailToolBarButton(Icon, "Play/Pause")
+        Btn3 = New ThumbnailToolBarButton(Icon, "Forward 10 seconds")
+        AddHandler Btn1.Click, AddressOf GlassButton4_Click
+        AddHandler Btn2.Click, AddressOf GlassButton1_Click
+        AddHandler Btn3.Click, AddressOf GlassButton6_Click
+        TaskbarManager.Instance.ThumbnailToolBars.AddButtons(Handle, Btn1, Btn2, Btn3)
     End Sub
 
 End Class

@@ -353,27 +353,25 @@ Partial Public Class Form1
     End Sub
 
     Private Sub GlassButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton3.Click
-        If IsFullscreen Then
-            Button1_Click(sender, e)
-            Return
-        End If
-        FormBorderStyle = FormBorderStyle.None
-        WindowState = FormWindowState.Maximized
-        Panel.Hide()
-        Full.Show()
-        Full2.Show()
-        Button1.Show()
-        IsFullscreen = True
+        SetFullscreen(Not IsFullscreen)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
-        FormBorderStyle = FormBorderStyle.Sizable
-        WindowState = FormWindowState.Normal
-        Panel.Show()
-        Full.Hide()
-        Full2.Hide()
-        Button1.Hide()
-        IsFullscreen = False
+        SetFullscreen(False)
+    End Sub
+
+    ''' <summary>
+    ''' Fullscreen is a borderless maximized window without its title bar, with Full, Full2 and Button1
+    ''' showing; leaving it gives back a normal sizable window.
+    ''' </summary>
+    Private Sub SetFullscreen(ByVal fullscreen As Boolean)
+        FormBorderStyle = If(fullscreen, FormBorderStyle.None, FormBorderStyle.Sizable)
+        WindowState = If(fullscreen, FormWindowState.Maximized, FormWindowState.Normal)
+        Panel.Visible = Not fullscreen
+        Full.Visible = fullscreen
+        Full2.Visible = fullscreen
+        Button1.Visible = fullscreen
+        IsFullscreen = fullscreen
     End Sub
 
     Private Sub Form1_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown

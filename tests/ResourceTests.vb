@@ -37,4 +37,22 @@ Public Class ResourceTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub EveryImageAndIconNamesSystemDrawingInFull()
+        Dim drawing As New List(Of String)
+        For Each table In {"GarveTra.Form1.resources", "GarveTra.Resources.resources"}
+            Using reader As New IO.BinaryReader(Program.GetManifestResourceStream(table))
+                reader.ReadBytes(8)
+                reader.ReadBytes(reader.ReadInt32())
+                reader.ReadBytes(8)
+                For Each index In Enumerable.Range(0, reader.ReadInt32())
+                    Dim typeName = reader.ReadString()
+                    If typeName.StartsWith("System.Drawing.") Then drawing.Add(typeName)
+                Next
+            End Using
+        Next
+        Assert.Equal(3, drawing.Count)
+        Assert.All(drawing, Sub(typeName) Assert.EndsWith(", System.Drawing, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a", typeName))
+    End Sub
+
 End Class

@@ -292,19 +292,21 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Converts the file at ConvertLocation with ffmpeg to the type chosen in ComboBox1, beside the original
-    ''' under the same name, on a thread of its own while ConvertLabel shows.
+    ''' under the same name, on a thread of its own while ConvertLabel shows. A file already there under that name
+    ''' is left as it is; a conversion that fails plays the error sound.
     ''' </summary>
     Private Sub GlassButton9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GlassButton9.Click
         Dim extension = ComboBox1.Text.Trim()
         ConvertLabelError.Visible = extension = ""
         If extension = "" Then Return
-        Dim arguments = String.Format("-y -i ""{0}"" ""{1}""", ConvertLocation, IO.Path.ChangeExtension(ConvertLocation, extension))
+        Dim arguments = String.Format("-n -i ""{0}"" ""{1}""", ConvertLocation, IO.Path.ChangeExtension(ConvertLocation, extension))
         ConvertLabel.Show()
         Dim converter As New Thread(
             Sub()
                 Try
                     Using ffmpeg = Process.Start(New ProcessStartInfo("ffmpeg", arguments) With {.UseShellExecute = False, .CreateNoWindow = True})
                         ffmpeg.WaitForExit()
+                        If ffmpeg.ExitCode <> 0 Then SystemSounds.Hand.Play()
                     End Using
                 Catch ex As Win32Exception
                     SystemSounds.Hand.Play()

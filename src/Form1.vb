@@ -84,8 +84,8 @@ Partial Public Class Form1
     ''' Off. Every use of them is late bound.
     ''' </summary>
     Public capt
-    Public a
-    Public b
+    Public dragOffsetX
+    Public dragOffsetY
     Public ConvertLocation As String
 
     ''' <summary>
@@ -331,12 +331,12 @@ Partial Public Class Form1
 
     Private Sub Panel_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel.MouseDown, Pic.MouseDown
         capt = True
-        a = MousePosition.X - Left
-        b = MousePosition.Y - Top
+        dragOffsetX = MousePosition.X - Left
+        dragOffsetY = MousePosition.Y - Top
     End Sub
 
     Private Sub Panel_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel.MouseMove, Pic.MouseMove
-        If capt Then Location = New Point(MousePosition.X - a, MousePosition.Y - b)
+        If capt Then Location = New Point(MousePosition.X - dragOffsetX, MousePosition.Y - dragOffsetY)
     End Sub
 
     Private Sub Panel_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel.MouseUp, Pic.MouseUp
